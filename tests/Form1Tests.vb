@@ -1,0 +1,114 @@
+''' <summary>
+''' Drives Form1 as the program joins it: the form is shown, its input boxes are filled, 分析
+''' (Button1) and 重新輸入 (Button2) are pressed with PerformClick and the result boxes are read.
+''' The expected figures were worked out apart from the program, from the formulas it names: the
+''' plotting positions 1 - (i - α)/(nt + β), the least-squares fit x = A·y + B, the return-period
+''' variates for F = 1 - 1/(λR) and the standard error √(1 + a(y - c + α ln ν)²)/√nn · s.
+''' </summary>
+Public Class Form1Tests
+
+    ''' <summary>Twenty-five annual maximum wave heights in metres, the same as ReturnPeriod.txt.</summary>
+    Private Shared ReadOnly Heights As String() = {"6.8", "7.4", "5.9", "8.6", "6.2", "7.1", "9.3", "5.6", "6.5", "7.8",
+        "6.0", "8.1", "7.0", "5.8", "6.9", "10.2", "6.3", "7.6", "5.5", "8.9", "6.6", "7.2", "6.1", "7.9", "6.4"}
+
+    Private Shared Function Box(form As Form1, name As String) As Control
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Writes the lines to a file of its own, fills the inputs and presses 分析.</summary>
+    Private Shared Function Analyse(lines As IEnumerable(Of String), h11 As String, h12 As String,
+                                    Optional headerLines As String = "0") As Form1
+        Dim path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(path, lines)
+        Dim form As New Form1()
+        form.Show()
+        Box(form, "FileName").Text = path
+        Box(form, "LineH").Text = headerLines
+        Box(form, "MaxLow").Text = h11
+        Box(form, "Filter").Text = h12
+        CType(Box(form, "Button1"), Button).PerformClick()
+        IO.File.Delete(path)
+        Return form
+    End Function
+
+    ''' <summary>nt, nn, λ, ν, the mean and the sample standard deviation.</summary>
+    Private Shared Function Summary(form As Form1) As String()
+        Return {"Max", "DataAfter", "AvrgeO", "UseRatio", "Averge", "Deviation"}.Select(Function(n) Box(form, n).Text).ToArray()
+    End Function
+
+    ''' <summary>Distribution m: A, B, the correlation, then the 10- and 100-year value, each with its standard error.</summary>
+    Private Shared Function Fit(form As Form1, m As Integer) As String()
+        Return {$"Pro{m}a", $"Pro{m}b", $"RR_{m}", $"XR{m}_1", $"SIGXR{m}_1", $"XR{m}_4", $"SIGXR{m}_4"}.Select(Function(n) Box(form, n).Text).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub AnalysisWithTheDefaultsFillsTheSummaryTheFitsAndTheBestFits()
+        Using form = Analyse(Heights, "0", "0")
+            Assert.Equal({"25", "25", "1.000", "1.000", "7.108", "1.212"}, Summary(form))
+            Assert.Equal({"0.984", "6.557", "0.997", "8.770", "0.526", "11.082", "0.986"}, Fit(form, 1))  ' Gumbel I
+            Assert.Equal({"0.723", "6.524", "0.981", "8.578", "0.720", "11.978", "1.857"}, Fit(form, 4))  ' Gumbel II, k = 5
+            Assert.Equal({"1.905", "5.374", "0.999", "8.830", "0.588", "11.045", "1.005"}, Fit(form, 8))  ' Weibull, k = 1.4
+            ' Weibull k = 1.4 passes every test and has both the highest correlation and the lowest MIR ratio.
+            Assert.Equal("Weibull分佈(k=1.40)", Box(form, "BestMIR").Text)
+            Assert.Equal("Weibull分佈(k=1.40)", Box(form, "BestRR").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResetPutsTheInputsBackAndEmptiesEveryResult()
+        Using form = Analyse(Heights, "6.0", "6.6")
+            Box(form, "YearA").Text = "30"
+            Box(form, "DataN").Text = "20"
+            Box(form, "LineH").Text = "1"
+            CType(Box(form, "Button2"), Button).PerformClick()
+            Assert.Equal({"ReturnPeriod.txt", "25", "25", "0", "0", "0"},
+                         {"FileName", "YearA", "DataN", "LineH", "MaxLow", "Filter"}.Select(Function(n) Box(form, n).Text))
+            Dim results As New List(Of String) From {"Max", "DataAfter", "AvrgeO", "UseRatio", "Averge", "Deviation", "BestMIR", "BestRR"}
+            For m = 1 To 9
+                results.AddRange({$"Pro{m}a", $"Pro{m}b", $"RR_{m}", $"MIR_{m}", $"DOL05_{m}", $"DO95_{m}", $"REC{m}"})
+                For i = 1 To 5
+                    results.AddRange({$"YR{m}_{i}", $"XR{m}_{i}", $"SIGXR{m}_{i}"})
+                Next
+            Next
+            Assert.Empty(results.Where(Function(n) Box(form, n).Text.Trim() <> ""))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Two header lines are skipped. 21 values are at or above h11 = 6.0 and 15 at or above
+    ''' h12 = 6.6 (both thresholds stand in the data), so λ = 21/25 and ν = 15/21; the mean, the
+    ''' deviation and the Gumbel I fit come from the top 15 alone, ranked against nt = 21.
+    ''' </summary>
+    <Fact>
+    Public Sub ThresholdsCountTheMaximaAndLimitTheFitToTheTopValues()
+        Using form = Analyse({"station", "annual maxima (m)"}.Concat(Heights), "6.0", "6.6", "2")
+            Assert.Equal({"21", "15", "0.840", "0.714", "7.827", "1.031"}, Summary(form))
+            Assert.Equal({"0.974", "6.787", "0.997", "8.800", "0.580", "11.099", "1.295"}, Fit(form, 1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadingStopsQuietlyAtTheEndOfTheFileOrAtALineThatDoesNotParse()
+        ' 20 values for 25 years: the five missing ones count as 0 and are counted at h11 = 0.
+        Using form = Analyse(Heights.Take(20), "0", "0")
+            Assert.Equal({"25", "25", "1.000", "1.000", "5.740", "3.154"}, Summary(form))
+        End Using
+        ' A line that does not parse after ten values: the values after it are not read.
+        Using form = Analyse(Heights.Take(10).Concat({"n/a"}).Concat(Heights.Skip(10)), "1", "1")
+            Assert.Equal({"10", "10", "0.400", "1.000", "7.120", "1.184"}, Summary(form))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' One value of 40 among 24 from 5.00 to 5.23 lies 4.80 standard deviations above the mean,
+    ''' beyond the upper DOL bound of every distribution for 25 values and ν = 1 (at most 4.56).
+    ''' </summary>
+    <Fact>
+    Public Sub AFarOutlierIsRejectedByEveryDistribution()
+        Using form = Analyse(Enumerable.Range(0, 24).Select(Function(i) (5 + i / 100).ToString()).Concat({"40"}), "0", "0")
+            Assert.All(Enumerable.Range(1, 9), Sub(m) Assert.Equal("1", Box(form, $"DO95_{m}").Text))
+            Assert.Equal("無適合者", Box(form, "BestMIR").Text)
+            Assert.Equal("無適合者", Box(form, "BestRR").Text)
+        End Using
+    End Sub
+End Class
