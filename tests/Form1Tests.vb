@@ -15,6 +15,10 @@ Public Class Form1Tests
         Return form.Controls.Find(name, True)(0)
     End Function
 
+    Private Shared Function Texts(form As Form1, ParamArray names As String()) As String()
+        Return names.Select(Function(n) Box(form, n).Text).ToArray()
+    End Function
+
     ''' <summary>Writes the lines to a file of its own, fills the inputs and presses 分析.</summary>
     Private Shared Function Analyse(lines As IEnumerable(Of String), h11 As String, h12 As String,
                                     Optional headerLines As String = "0") As Form1
@@ -33,12 +37,12 @@ Public Class Form1Tests
 
     ''' <summary>nt, nn, λ, ν, the mean and the sample standard deviation.</summary>
     Private Shared Function Summary(form As Form1) As String()
-        Return {"Max", "DataAfter", "AvrgeO", "UseRatio", "Averge", "Deviation"}.Select(Function(n) Box(form, n).Text).ToArray()
+        Return Texts(form, "Max", "DataAfter", "AvrgeO", "UseRatio", "Averge", "Deviation")
     End Function
 
     ''' <summary>Distribution m: A, B, the correlation, then the 10- and 100-year value, each with its standard error.</summary>
     Private Shared Function Fit(form As Form1, m As Integer) As String()
-        Return {$"Pro{m}a", $"Pro{m}b", $"RR_{m}", $"XR{m}_1", $"SIGXR{m}_1", $"XR{m}_4", $"SIGXR{m}_4"}.Select(Function(n) Box(form, n).Text).ToArray()
+        Return Texts(form, $"Pro{m}a", $"Pro{m}b", $"RR_{m}", $"XR{m}_1", $"SIGXR{m}_1", $"XR{m}_4", $"SIGXR{m}_4")
     End Function
 
     <Fact>
@@ -62,7 +66,7 @@ Public Class Form1Tests
             Box(form, "LineH").Text = "1"
             CType(Box(form, "Button2"), Button).PerformClick()
             Assert.Equal({"ReturnPeriod.txt", "25", "25", "0", "0", "0"},
-                         {"FileName", "YearA", "DataN", "LineH", "MaxLow", "Filter"}.Select(Function(n) Box(form, n).Text))
+                         Texts(form, "FileName", "YearA", "DataN", "LineH", "MaxLow", "Filter"))
             Dim results As New List(Of String) From {"Max", "DataAfter", "AvrgeO", "UseRatio", "Averge", "Deviation", "BestMIR", "BestRR"}
             For m = 1 To 9
                 results.AddRange({$"Pro{m}a", $"Pro{m}b", $"RR_{m}", $"MIR_{m}", $"DOL05_{m}", $"DO95_{m}", $"REC{m}"})
