@@ -7,9 +7,8 @@
 ''' </summary>
 Public Class Form1Tests
 
-    ''' <summary>Twenty-five annual maximum wave heights in metres, the same as ReturnPeriod.txt.</summary>
-    Private Shared ReadOnly Heights As String() = {"6.8", "7.4", "5.9", "8.6", "6.2", "7.1", "9.3", "5.6", "6.5", "7.8",
-        "6.0", "8.1", "7.0", "5.8", "6.9", "10.2", "6.3", "7.6", "5.5", "8.9", "6.6", "7.2", "6.1", "7.9", "6.4"}
+    ''' <summary>The twenty-five annual maximum wave heights in metres of the shipped ReturnPeriod.txt.</summary>
+    Private Shared ReadOnly Heights As String() = IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ReturnPeriod.txt"))
 
     Private Shared Function Box(form As Form1, name As String) As Control
         Return form.Controls.Find(name, True)(0)
