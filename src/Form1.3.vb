@@ -52,30 +52,33 @@ Partial Public Class Form1
         Dim X(501) As Double
         sa = My.Computer.FileSystem.OpenTextFileReader(AA1, System.Text.Encoding.Default)
         Dim ND As Integer
-        ' LineH text is converted implicitly for this comparison and the loop below. Non-numeric
-        ' text throws here, outside the Try. Header lines are read and discarded.
-        If lh1 = 0 Then
-        Else
-            For i = 1 To lh1
-                BB1 = sa.ReadLine()
-            Next
-        End If
         Try
-            ' Reads YearA values, one per line, into X(1) onward; X has room for 501. A line that
-            ' fails to parse, a missing line or an index past 501 ends reading through the Catch
-            ' with no message, leaving the rest of X at 0.
-            For i = 1 To yy1
+            ' LineH text is converted implicitly for this comparison and the loop below. Non-numeric
+            ' text throws here into the Catch. Header lines are read and discarded.
+            If lh1 = 0 Then
+            Else
+                For i = 1 To lh1
+                    BB1 = sa.ReadLine()
+                Next
+            End If
+            ' Reads DataN values, one per line, into X(1) onward; X has room for 501. A line that
+            ' fails to parse, a missing line or an index past 501 ends reading through the Catch,
+            ' which closes the file, shows the error and stops the analysis.
+            For i = 1 To NN1
                 BB1 = sa.ReadLine()
                 X(i) = Double.Parse(BB1)
             Next
             sa.Close()
         Catch ex As Exception
+            sa.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         '---------------------------------
         For i = 1 To NN1
-            ' Exchange sort into descending order over the first DataN entries, so X(1) is the
-            ' largest. Entries past those read are 0 and sink to the end.
+            ' Exchange sort into descending order over the DataN entries read, so X(1) is the
+            ' largest.
             For j = i + 1 To NN1
                 If X(i) < X(j) Then
                     RN = X(i)

@@ -18,18 +18,34 @@ Public Class Form1Tests
         Return names.Select(Function(n) Box(form, n).Text).ToArray()
     End Function
 
-    ''' <summary>Writes the lines to a file of its own, fills the inputs and presses 分析.</summary>
+    ''' <summary>
+    ''' Writes the lines to a file of its own, fills the inputs and presses 分析. A timer closes each
+    ''' message box that 分析 shows, and messages counts them.
+    ''' </summary>
     Private Shared Function Analyse(lines As IEnumerable(Of String), h11 As String, h12 As String,
-                                    Optional headerLines As String = "0") As Form1
+                                    Optional headerLines As String = "0", Optional years As String = "25",
+                                    Optional ByRef messages As Integer = 0) As Form1
         Dim path As String = IO.Path.GetTempFileName()
         IO.File.WriteAllLines(path, lines)
         Dim form As New Form1()
         form.Show()
         Box(form, "FileName").Text = path
         Box(form, "LineH").Text = headerLines
+        Box(form, "YearA").Text = years
         Box(form, "MaxLow").Text = h11
         Box(form, "Filter").Text = h12
-        CType(Box(form, "Button1"), Button).PerformClick()
+        Dim shown As Integer = 0
+        Using closer As New Timer() With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        For Each dialog In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                            shown += 1
+                                            dialog.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            CType(Box(form, "Button1"), Button).PerformClick()
+        End Using
+        messages = shown
         IO.File.Delete(path)
         Return form
     End Function
@@ -91,14 +107,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ReadingStopsQuietlyAtTheEndOfTheFileOrAtALineThatDoesNotParse()
-        ' 20 values for 25 years: the five missing ones count as 0 and are counted at h11 = 0.
-        Using form = Analyse(Heights.Take(20), "0", "0")
-            Assert.Equal({"25", "25", "1.000", "1.000", "5.740", "3.154"}, Summary(form))
+    Public Sub ReadingTakesNdataValuesAndStopsWithAMessageAtALineThatDoesNotParse()
+        ' 25 values in 20 years: all 25 are read, so λ = 25/20.
+        Using form = Analyse(Heights, "0", "0", years:="20")
+            Assert.Equal({"25", "25", "1.250", "1.000", "7.108", "1.212"}, Summary(form))
         End Using
-        ' A line that does not parse after ten values: the values after it are not read.
-        Using form = Analyse(Heights.Take(10).Concat({"n/a"}).Concat(Heights.Skip(10)), "1", "1")
-            Assert.Equal({"10", "10", "0.400", "1.000", "7.120", "1.184"}, Summary(form))
+        ' A line that does not parse after ten values: a message, and no result.
+        Dim messages As Integer
+        Using form = Analyse(Heights.Take(10).Concat({"n/a"}).Concat(Heights.Skip(10)), "1", "1", messages:=messages)
+            Assert.Equal(1, messages)
+            Assert.All(Summary(form), Sub(text) Assert.Equal("", text))
         End Using
     End Sub
 
