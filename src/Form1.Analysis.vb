@@ -12,7 +12,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim i As Integer
-        Dim BB1 As String = ""
         Dim AA1 As String = FileName.Text
         Dim lh1 As String = LineH.Text
         Dim yy1 As String = YearA.Text
@@ -32,7 +31,6 @@ Partial Public Class Form1
         Dim nr(5) As Double
         Dim qr(5) As Double
         Dim w, yy As Double
-        Dim avee(1001) As Double
         NL = 0
         NU = 0
         No = 0
@@ -58,15 +56,14 @@ Partial Public Class Form1
             If lh1 = 0 Then
             Else
                 For i = 1 To lh1
-                    BB1 = sa.ReadLine()
+                    sa.ReadLine()
                 Next
             End If
             ' Reads DataN values, one per line, into X(1) onward; X has room for 501. A line that
             ' fails to parse, a missing line or an index past 501 ends reading through the Catch,
             ' which closes the file, shows the error and stops the analysis.
             For i = 1 To NN1
-                BB1 = sa.ReadLine()
-                X(i) = Double.Parse(BB1)
+                X(i) = Double.Parse(sa.ReadLine())
             Next
             sa.Close()
         Catch ex As Exception
@@ -198,12 +195,11 @@ Partial Public Class Form1
             sumYY = 0
             sumXY = 0
             For i = 1 To NB
-                avee(i) = X(i)
-                sumX = sumX + avee(i)
+                sumX = sumX + X(i)
                 sumY = sumY + r(i)
-                sumXX = sumXX + avee(i) * avee(i)
+                sumXX = sumXX + X(i) * X(i)
                 sumYY = sumYY + r(i) * r(i)
-                sumXY = sumXY + avee(i) * r(i)
+                sumXY = sumXY + X(i) * r(i)
             Next i
             ' X is regressed on the reduced variate, so bb is the scale and BT1 the location, and
             ' a design value is bb * r + BT1. NB = 1 makes the denominator zero.
@@ -402,9 +398,8 @@ Partial Public Class Form1
             ' exceeds it.
             qs = Math.Exp(qn + NW1 * System.Math.Log(NB) + NW2 * (System.Math.Log(NB) ^ 2))  '   （大于同類可靠x值）
 
-            Dim NAA As Double = 1 - rc
             M21 = 0
-            If NAA > qs Then M21 = 1
+            If 1 - rc > qs Then M21 = 1
 
             '   計算 可靠度
             If m1 = 1 Then
