@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim i As Integer
-        Dim AA1 As String = FileName.Text
+        Dim dataFile As String = FileName.Text
         Dim lh1 As String = LineH.Text
         Dim yy1 As String = YearA.Text
         Dim NN1 As String = DataN.Text
@@ -46,9 +46,9 @@ Partial Public Class Form1
         rc = 0
         RR = 0
         Dim sumX, sumY, sumXX, sumYY, sumXY, bd As Double
-        Dim sa As IO.TextReader
+        Dim reader As IO.TextReader
         Dim X(501) As Double
-        sa = My.Computer.FileSystem.OpenTextFileReader(AA1, System.Text.Encoding.Default)
+        reader = My.Computer.FileSystem.OpenTextFileReader(dataFile, System.Text.Encoding.Default)
         Dim ND As Integer
         Try
             ' LineH text is converted implicitly for this comparison and the loop below. Non-numeric
@@ -56,18 +56,18 @@ Partial Public Class Form1
             If lh1 = 0 Then
             Else
                 For i = 1 To lh1
-                    sa.ReadLine()
+                    reader.ReadLine()
                 Next
             End If
             ' Reads DataN values, one per line, into X(1) onward; X has room for 501. A line that
             ' fails to parse, a missing line or an index past 501 ends reading through the Catch,
             ' which closes the file, shows the error and stops the analysis.
             For i = 1 To NN1
-                X(i) = Double.Parse(sa.ReadLine())
+                X(i) = Double.Parse(reader.ReadLine())
             Next
-            sa.Close()
+            reader.Close()
         Catch ex As Exception
-            sa.Close()
+            reader.Close()
             MsgBox(ex.Message)
             Exit Sub
         End Try
